@@ -1,7 +1,7 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnDecryptFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDecryptFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecryptFile.Click
         Try
             ResetPBTotal()
             'This decrypts a file Encrypted/Decrypted text boxes are not used
@@ -170,7 +170,7 @@ Partial Public Class Main
             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error:  There was unexpected error - " & ex.Message)
         End Try
     End Sub
-    Private Sub btnEncryptfileCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEncryptfileCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptfileCompress.Click
         'Encrypt whole folder of file. Compress ecncrypted files
         If BWCompress.IsBusy <> True Then
             ResetPBTotal()
@@ -196,11 +196,11 @@ Partial Public Class Main
             Me.Cursor = Cursors.Default
         End If
     End Sub
-    Private Sub lnkPassword_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkPassword_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPassword.LinkClicked
         boolPasswordfromEncFile = True
         Password.Show() 'displays the form to type in the password
     End Sub
-    Private Sub SSUpDwn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SSUpDwn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSUpDwn.Click
         ' Going by the code, True means BGDisplaytext is showing. This branch hides it and clears
         ' the flag, and the other branch shows it and sets the flag.
         If boolUpDwn_isdown = True Then
@@ -219,19 +219,19 @@ Partial Public Class Main
             boolUpDwn_isdown = True
         End If
     End Sub
-    Private Sub rtxtDisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rtxtDisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxtDisplay.Click
         ' Only the exact placeholder text is cleared, so clicking never removes typed text.
         If rtxtDisplay.Text = "-type text here to encrypt and save-" Then rtxtDisplay.Text = ""
     End Sub
-    Private Sub lblOutput_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lblOutput_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblOutput.LinkClicked
         ResetPBTotal()
         BrowseDecryptedfilefolder()
     End Sub
-    Private Sub lblInput_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lblInput_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblInput.LinkClicked
         ResetPBTotal()
         BrowseEncryptedFilefolder()
     End Sub
-    Private Sub rtxtSystemout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rtxtSystemout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxtSystemout.Click
         Dim msgboxresult = MsgBox("Would you like to clear the program output window?", MsgBoxStyle.YesNo, "SFE - Clear text")
         If msgboxresult = vbYes Then
             rtxtSystemout.Text = ""
@@ -242,7 +242,7 @@ Partial Public Class Main
         End If
     End Sub
     'Radiobuttons on btn text (actions in text box)
-    Private Sub RadioFiles_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioFiles_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioFiles.CheckedChanged
         ' CheckedChanged also fires when a button loses its check, so flags change only for the
         ' newly checked button. Files and Folders both clear the recursive flag, and Recursive
         ' clears the files flag.
@@ -253,7 +253,7 @@ Partial Public Class Main
             lblOutput.Text = "Output file"
         End If
     End Sub
-    Private Sub RadioFolders_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioFolders_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioFolders.CheckedChanged
         If RadioFolders.Checked = True Then
             boolRadioFiles_isselected = False
             boolRadioRecursive_isselected = False
@@ -261,7 +261,7 @@ Partial Public Class Main
             lblOutput.Text = "Output folder"
         End If
     End Sub
-    Private Sub RadioRecursive_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioRecursive_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioRecursive.CheckedChanged
         If RadioRecursive.Checked = True Then
             boolRadioRecursive_isselected = True
             boolRadioFiles_isselected = False
@@ -270,7 +270,7 @@ Partial Public Class Main
         End If
     End Sub
     'Radio buttons on The menu and hat after the menu
-    Private Sub RadioKeepOriginalFiles_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioKeepOriginalFiles_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioKeepOriginalFiles.CheckedChanged
         If RadioKeepOriginalFiles.Checked = True Then
             ' The "remain" message is held back until the option has been switched off once.
             If boolFirstchangeofRadioKeep = True Then
@@ -283,7 +283,7 @@ Partial Public Class Main
             boolRadioKeepOriginals_isselected = False
         End If
     End Sub
-    Private Sub RadioCompressNO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioCompressNO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioCompressNO.CheckedChanged
         If RadioCompressNO.Checked = True Then
             ' As with keep-originals, the "not compressed" message appears only after compression
             ' has been turned on once.
@@ -318,13 +318,13 @@ Partial Public Class Main
             boolUpDwn_isdown = True
         End If
     End Sub
-    Private Sub TimerRC_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerRC_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerRC.Tick
         If My.Computer.FileSystem.FileExists("c:\temp\Simple File Encryptor") = True Then
         End If
         If My.Computer.FileSystem.FileExists("c:\temp\Simple File Encryptor") = True Then
         End If
     End Sub
-    Private Sub TimerMinme_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerMinme_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerMinme.Tick
         Me.Hide() 'Minimize
         ' Stopping here means the timer hides the form only once per Start.
         TimerMinme.Stop() 'stop. When visible again, I want to start again
@@ -333,7 +333,7 @@ Partial Public Class Main
     ''' This runs on the worker thread, and its outcome reaches RunWorkerCompleted through
     ''' boolErrorEncDec.
     ''' </summary>
-    Private Sub BWEncrypt_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) 'This sub runs this thread
+    Private Sub BWEncrypt_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWEncrypt.DoWork 'This sub runs this thread
         Try
             If boolEncrFileorFolder = True Then
                 If boolRadioFiles_isselected = True Then
@@ -362,7 +362,7 @@ Partial Public Class Main
     ''' This runs after DoWork ends and reads boolErrorEncDec to choose the log lines, the sound and
     ''' whether the original is deleted.
     ''' </summary>
-    Private Sub BWEncrypt_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWEncrypt_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWEncrypt.RunWorkerCompleted
         If boolEncrFileorFolder = True Then
             If boolRadioFiles_isselected = True Then
                 If boolErrorEncDec = False Then
@@ -436,12 +436,239 @@ Partial Public Class Main
     ''' The output goes to strDecodedtext, and any exception becomes boolErrorEncDec = True instead
     ''' of reaching the caller.
     ''' </summary>
-    Private Sub BWDecrypt_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWDecrypt_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWDecrypt.DoWork
         Try
             strDecodedtext = Module1.Decoding_StringReturn(strDecrypttext, Module1.strPassword)
             boolErrorEncDec = False 'Reset back to false
         Catch ex As Exception
             boolErrorEncDec = True
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the title and version line, then either takes a context-menu command
+    ''' (SimpleFileEncryptor.exe -N path, see WriteSimpleFileEncryptorRC) or runs the home build.
+    ''' </summary>
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        SetText_rtxtSystemout(My.Application.Info.Title & String.Format(" - Version {0}", My.Application.Info.Version.ToString))
+        Dim args = My.Application.CommandLineArgs
+        If args.Count = 2 AndAlso args(0) Like "-[1-4]" Then
+            '1=Encrypt Folder, 2=Encrypt File, 3=Decrypt File, 4=Decrypt Folder. main2 reads the
+            'paths each one needs: a file is encrypted beside itself, a folder into itself.
+            boolEncryptFolderRightClick = (args(0) = "-1")
+            boolEncryptFileRightClick = (args(0) = "-2")
+            boolDecryptFileRightClick = (args(0) = "-3")
+            boolDecryptFolderRightClick = (args(0) = "-4")
+            strSelectedfile = args(1)
+            strSelectedoutfile = args(1)
+            strSelectedinfolder = args(1)
+            strSelectedoutfolder = args(1)
+            boolIsDecryptpasswordentry = boolDecryptFileRightClick Or boolDecryptFolderRightClick
+            boolLoadfromrightclick = True
+            BWKillBatch.RunWorkerAsync()
+            Password.Show() 'hides this form, and shows main2 once the password is accepted
+            Exit Sub
+        End If
+        BWHomeBuild.RunWorkerAsync()
+    End Sub
+    Private Sub Main_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+        Minme()
+    End Sub
+    Private Sub TabControlEncText_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControlEncText.SelectedIndexChanged
+        tabswitch()
+    End Sub
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click, ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click, SettingsToolStripMenuItem1.Click
+        Settings.Show()
+    End Sub
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        AboutBox.Show()
+    End Sub
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
+        If BWCheckforUpdateStartup.IsBusy = False Then BWCheckforUpdateStartup.RunWorkerAsync()
+    End Sub
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, NI_SFEMain.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
+    'Text tab
+    Private Sub btnEncrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncrypt.Click
+        'The Password form's default path encrypts the text once a new password is set.
+        boolIsDecryptpasswordentry = False
+        Password.Show()
+    End Sub
+    Private Sub btnDecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecrypt.Click
+        If strPassword = "" Then
+            boolIsDecryptpasswordentry = True
+            boolGobacktoDecrypttext = True 'the Password form clicks here again once it is set
+            Password.Show()
+            Exit Sub
+        End If
+        strDecrypttext = rtxtDisplay.Text
+        picLoadcirc.Visible = True
+        btnDecrypt.Enabled = False
+        Me.Cursor = Cursors.AppStarting
+        SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - Starting decryption process")
+        BWDecrypt.RunWorkerAsync()
+    End Sub
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
+        If OFDLoad.ShowDialog() = DialogResult.OK Then
+            rtxtDisplay.LoadFile(OFDLoad.FileName, RichTextBoxStreamType.PlainText)
+            SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File loaded: " & OFDLoad.FileName)
+        End If
+    End Sub
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If SaveFileDialogDecrypt.ShowDialog() = DialogResult.OK And SaveFileDialogDecrypt.FileName.Length > 0 Then
+            rtxtDisplay.SaveFile(SaveFileDialogDecrypt.FileName, RichTextBoxStreamType.PlainText)
+            SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File saved to " & SaveFileDialogDecrypt.FileName)
+        End If
+    End Sub
+
+    'File tab
+    Private Sub btnEncryptfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptfile.Click
+        Try
+            ResetPBTotal()
+            If txtEncryptfile.Text = "" Then
+                BrowseEncryptedFilefolder()
+                If txtEncryptfile.Text = "" Then Exit Sub
+            End If
+            If txtDecryptfile.Text = "" Then
+                BrowseDecryptedfilefolder()
+                If txtDecryptfile.Text = "" Then Exit Sub
+            End If
+            If strPassword = "" Then
+                boolPasswordfromEncFile = True
+                boolGobacktoEncrypt = True 'the Password form clicks here again once it is set
+                boolIsDecryptpasswordentry = False
+                Password.Show()
+                Exit Sub
+            End If
+            ' Compression comes first and ends by calling this handler again with
+            ' boolIsCompressed set, which then goes on to encrypt the compressed file(s).
+            If boolRadioCompressYES_isselected = True And boolIsCompressed = False Then
+                btnEncryptfileCompress_Click(sender, e)
+                Exit Sub
+            End If
+            If boolRadioFiles_isselected = True Then
+                boolEncrFileorFolder = True
+                Me.Cursor = Cursors.AppStarting
+                Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
+                Crypto.Key = strPassword 'key for AES
+                Crypto.Encoding = Crypto.EncodingType.BASE_64
+                SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Starting file encryption process")
+                BWEncrypt.RunWorkerAsync()
+            Else
+                EncryptFolder()
+            End If
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            WAVError.Play()
+            SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error:  There was unexpected error - " & ex.Message)
+        End Try
+        boolIsCompressed = False
+    End Sub
+
+    ''' <summary>
+    ''' Encrypts every file of strSelectedinfolder (with its sub folders in Sub Directories mode;
+    ''' after compression only the .gz files) into strSelectedoutfolder as name.aes.sfe, mirroring
+    ''' the sub folders as the folder branch of btnDecryptFile_Click does.
+    ''' </summary>
+    Public Sub EncryptFolder()
+        Try
+            Dim objfilecollection = My.Computer.FileSystem.GetFiles(strSelectedinfolder, If(boolRadioRecursive_isselected, FileIO.SearchOption.SearchAllSubDirectories, FileIO.SearchOption.SearchTopLevelOnly), If(boolIsCompressed, "*.gz", "*"))
+            Me.Cursor = Cursors.AppStarting
+            PBTotal.Visible = True
+            PBTotal.Value = 0
+            PBTotal.Maximum = objfilecollection.Count
+            For Each strFileinlist In objfilecollection
+                Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
+                Crypto.Key = strPassword 'key for AES
+                Crypto.Encoding = Crypto.EncodingType.BASE_64
+                SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File in: " & strFileinlist)
+                Dim Divideoutpath() = Split(System.IO.Path.GetDirectoryName(strFileinlist), strSelectedinfolder)
+                Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & "\" & System.IO.Path.GetFileName(strFileinlist) & ".aes.sfe"
+                My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(strOutputFinalpathEX))
+                If Crypto.EncryptFile(strFileinlist, strOutputFinalpathEX) = True Then
+                    SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File Encrypted: " & strOutputFinalpathEX)
+                    If boolRadioKeepOriginals_isselected = False Then
+                        My.Computer.FileSystem.DeleteFile(strFileinlist)
+                        SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Unencrypted file deleted: " & strFileinlist)
+                    End If
+                Else
+                    SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File failed to Encrypt: " & strFileinlist & " - " & Crypto.CryptoException.Message)
+                    boolErrorEncDec = True
+                End If
+                PBTotalInc(1)
+            Next
+        Catch ex As Exception
+            boolErrorEncDec = True
+            SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error:  There was unexpected error - " & ex.Message)
+        End Try
+        Crypto.Clear()
+        Me.Cursor = Cursors.Default
+        If boolErrorEncDec = True Then
+            WAVError.Play()
+            boolErrorEncDec = False
+        Else
+            WAVSuccess.Play()
+        End If
+        strPassword = ""
+        txtPassword.Text = ""
+        txtEncryptfile.Text = ""
+        txtDecryptfile.Text = ""
+        SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Encryption password now reset")
+    End Sub
+
+    'Tray icon menu: Encrypt or Decrypt > File or Folder pick the path and ask for the password.
+    'Password.vb then resumes through Encrypt, Decrypt, EncryptFolder or DecryptFolder, which call
+    'the buttons' handlers directly, because PerformClick does nothing while the window is hidden.
+    Private Sub TrayFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileToolStripMenuItem1.Click, FileToolStripMenuItem2.Click
+        If OFDEncDecFiles.ShowDialog() <> DialogResult.OK Then Exit Sub
+        strSelectedfile = OFDEncDecFiles.FileName
+        If sender Is FileToolStripMenuItem1 Then
+            strSelectedoutfile = strSelectedfile & ".aes.sfe"
+            boolPasswordfromEncFile_NotifyIcon = True
+            boolGoBacktoEncryptSUB = True
+        Else
+            strSelectedoutfile = Split(strSelectedfile, ".aes.sfe")(0)
+            boolGoBacktoDecryptSUB = True
+        End If
+        boolIsDecryptpasswordentry = boolGoBacktoDecryptSUB
+        Password.Show()
+    End Sub
+    Private Sub TrayFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderToolStripMenuItem.Click, FolderToolStripMenuItem1.Click
+        If FBDEncDecFolders.ShowDialog() <> DialogResult.OK Then Exit Sub
+        strSelectedinfolder = FBDEncDecFolders.SelectedPath
+        strSelectedoutfolder = strSelectedinfolder 'into the folder itself, as the context menu does
+        If RadioFiles.Checked = True Then RadioFolders.Checked = True
+        If sender Is FolderToolStripMenuItem Then
+            boolPasswordfromEncFile_NotifyIcon = True
+            boolGoBacktoEncryptFolderSUB = True
+        Else
+            boolGoBacktoDecryptFolderSUB = True
+        End If
+        boolIsDecryptpasswordentry = boolGoBacktoDecryptFolderSUB
+        Password.Show()
+    End Sub
+    Public Sub Encrypt()
+        RadioFiles.Checked = True
+        txtEncryptfile.Text = strSelectedfile
+        txtDecryptfile.Text = strSelectedoutfile
+        btnEncryptfile_Click(btnEncryptfile, EventArgs.Empty)
+    End Sub
+    Public Sub Decrypt()
+        RadioFiles.Checked = True
+        txtEncryptfile.Text = strSelectedfile
+        txtDecryptfile.Text = strSelectedoutfile
+        btnDecryptFile_Click(btnDecryptFile, EventArgs.Empty)
+    End Sub
+    Public Sub DecryptFolder()
+        txtEncryptfile.Text = strSelectedinfolder
+        txtDecryptfile.Text = strSelectedoutfolder
+        btnDecryptFile_Click(btnDecryptFile, EventArgs.Empty)
     End Sub
 End Class

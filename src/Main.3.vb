@@ -14,7 +14,7 @@ Imports SimpleFileEncryptor.Pinvoke
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub BWDecrypt_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWDecrypt_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWDecrypt.RunWorkerCompleted
         btnDecrypt.Enabled = True
 
         If boolErrorEncDec = True Then
@@ -75,7 +75,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub BWCompress_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWCompress_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWCompress.DoWork
         Try
 
             ' Single-file mode compresses one file and returns without scanning any folder. The
@@ -125,7 +125,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWCompress_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWCompress_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWCompress.RunWorkerCompleted
         Me.Cursor = Cursors.Default
 
         ' Encryption starts only when compression succeeded and is selected. On failure the error
@@ -157,11 +157,13 @@ Partial Public Class Main
                     strsplitoutput = Split(strSelectedoutfile, ".aes.sfe")
                     strSelectedoutfile = strsplitoutput(0) + ".gz.aes.sfe"
                     txtDecryptfile.Text = strSelectedoutfile
-                    ' Compression hands over to encryption by clicking the encrypt button from
-                    ' code. This runs on the UI thread once the compress worker has completed.
-                    btnEncryptfile.PerformClick()
+                    ' Compression hands over to encryption by calling the encrypt button's
+                    ' handler, which also works while the window is hidden in the tray
+                    ' (PerformClick does not). This runs on the UI thread once the compress
+                    ' worker has completed.
+                    btnEncryptfile_Click(btnEncryptfile, EventArgs.Empty)
                 Else
-                    btnEncryptfile.PerformClick()
+                    btnEncryptfile_Click(btnEncryptfile, EventArgs.Empty)
                 End If
 
             End If
@@ -173,7 +175,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWHomeBuild_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWHomeBuild_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWHomeBuild.DoWork
         Try
             homebuild()
         Catch ex As Exception
@@ -184,7 +186,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWHomeBuild_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWHomeBuild_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWHomeBuild.RunWorkerCompleted
 
         ' The ElseIf chain logs only the first failure found, in this order: install directory,
         ' batch file, settings read, settings write.
@@ -214,7 +216,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub BWKillBatch_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWKillBatch_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWKillBatch.DoWork
         Try
             Dim PIDID As Integer
             ' Each line of pid.ini is split on "=". In any record holding a "PID" field, every
@@ -264,7 +266,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWCheckforUpdateStartup_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWCheckforUpdateStartup_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWCheckforUpdateStartup.DoWork
 
         If My.Computer.Network.IsAvailable = True Then
             Dim strbuildversion As String
@@ -295,7 +297,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub BWCheckforUpdateStartup_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWCheckforUpdateStartup_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWCheckforUpdateStartup.RunWorkerCompleted
 
         ' Each result flag is cleared as it is reported, so a later check starts from False.
         If boolUpdateAvailiable = True Then

@@ -143,11 +143,11 @@ Partial Public Class Main
         NI_SFEMain.ShowBalloonTip(intTime)
     End Sub
 
-    Private Sub btnEncryptboxEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEncryptboxEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptboxEnable.Click, StartToolStripMenuItem.Click
         EncryptBoxStartRun()
 
     End Sub
-    Private Sub btnEncryptboxPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEncryptboxPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptboxPause.Click, PauseToolStripMenuItem.Click
         ' Pausing stops only the timer. The watcher keeps raising events, so new files keep being
         ' queued and are processed once the timer runs again.
         If FSWEncryptBox.EnableRaisingEvents = True Then
@@ -159,7 +159,7 @@ Partial Public Class Main
     ''' <summary>
     ''' The queue is not cleared. Files still listed are processed the next time the box is started.
     ''' </summary>
-    Private Sub btnEncryptboxDisable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEncryptboxDisable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptboxDisable.Click, StopToolStripMenuItem.Click
         FSWEncryptBox.EnableRaisingEvents = False
         TimerEncryptBox.Stop()
         SetText_rtxtSystemout(Date.Now & " - Encrypt Box has stopped.")
@@ -167,7 +167,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub btnEncryptBox_Path_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEncryptBox_Path_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncryptBox_Path.Click
         If FBDEncryptbox_Encrypt_Source.ShowDialog = Windows.Forms.DialogResult.OK And FBDEncryptbox_Encrypt_Source.SelectedPath.Length > 0 Then
             FSWEncryptBox.Path = FBDEncryptbox_Encrypt_Source.SelectedPath
             txtEncryptboxlocation.Text = FSWEncryptBox.Path
@@ -176,7 +176,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub lnkHelpFilter_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkHelpFilter_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelpFilter.LinkClicked
         MsgBox(("Filter string examples: " & vbNewLine & " *.*                  - All files" & vbNewLine & _
                    " *.txt               - All files with a ""txt"" extension." & vbNewLine & _
                    " *recipe.doc  - All files ending in ""recipe"" with a ""doc"" extension." & vbNewLine & _
@@ -188,7 +188,7 @@ Partial Public Class Main
                    "MyReport.Doc matches only MyReport.doc."), MsgBoxStyle.Information, "Filter Strings")
     End Sub
 
-    Private Sub chkSound_EB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkSound_EB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSound_EB.CheckedChanged
         ' While LoadEncryptBoxSettings sets the checkboxes in code, this flag suppresses the
         ' change messages. Only changes made by the user are logged.
         If boolEncryptboxSettingsin = False Then
@@ -200,7 +200,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub chkSubdirectories_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkSubdirectories_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSubdirectories.CheckedChanged
         If boolEncryptboxSettingsin = False Then
             If chkSubdirectories.CheckState = CheckState.Checked Then
                 SetText_rtxtSystemout(Date.Now & " - Encrypt Box sub directores enabled.")
@@ -210,7 +210,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub chkDelorg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkDelorg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDelorg.CheckedChanged
         If boolEncryptboxSettingsin = False Then
             If chkDelorg.CheckState = CheckState.Checked Then
                 SetText_rtxtSystemout(Date.Now & " - Encrypt Box original unencrypted files will be deleted.")
@@ -220,7 +220,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub chkOutput_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkOutput_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOutput.CheckedChanged
         If boolEncryptboxSettingsin = False Then
             If chkOutput.CheckState = CheckState.Checked Then
                 SetText_rtxtSystemout(Date.Now & " - Encrypt Box output will be displayed.")
@@ -230,7 +230,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub FSWEncryptBox_Created(ByVal sender As System.Object, ByVal e As System.IO.FileSystemEventArgs)
+    Private Sub FSWEncryptBox_Created(ByVal sender As System.Object, ByVal e As System.IO.FileSystemEventArgs) Handles FSWEncryptBox.Created
         ' The output folder is always the watcher root, even when the new file is in a
         ' subdirectory.
         Module1.strSelectedoutfolder = FSWEncryptBox.Path
@@ -257,7 +257,7 @@ Partial Public Class Main
     ''' Only one file is processed per worker run. The worker starts only when it is idle and the
     ''' queue is non-empty, so files are handled one at a time in queue order.
     ''' </summary>
-    Private Sub TimerEncryptBox_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerEncryptBox_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEncryptBox.Tick
         Try
             If lstEncryptbox_Queue.Items.Count > 0 Then
                 If BWEncryptBox.IsBusy <> True Then
@@ -271,14 +271,14 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWEncryptBox_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BWEncryptBox_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWEncryptBox.DoWork
         Dim Encrypt_password As String = Module1.strPassword
         Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
         Crypto.Key = Encrypt_password
         Crypto.Encoding = Crypto.EncodingType.BASE_64
 
         Dim strEncryptbox_Filename_INTemp As String = lstEncryptbox_Queue.Items.Item(0)
-        Dim arrFileInArr As String() = Split(strEncryptbox_Filename_INTemp, "\")
+        Dim arrFileInArr As String() = Split(strEncryptbox_Filename_INTemp, IO.Path.DirectorySeparatorChar)
         Dim intArrayRecount As Integer
         Dim iLoop As Integer
         intArrayRecount = -1
@@ -307,7 +307,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub BWEncryptBox_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BWEncryptBox_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWEncryptBox.RunWorkerCompleted
         If chkOutput.CheckState = CheckState.Checked Then
             If boolErrorEncDec = False Then
                 SetText_rtxtSystemout(Date.Now & " - Encrypt Box file encrypted: " & strEncryptboxFile_IN)

@@ -14,6 +14,8 @@ Public Class main2
     Private o As Integer = 0 'file counter for folder encryption
     Private f As Integer 'number of files total to encrypt
     Private strCurrentFileOut As String
+    'With needs an expression: this field gives the With blocks below Crypto's shared members.
+    Private Crypto As Crypto
 
     ''' <summary>
     ''' Closing the form ends the whole process, including any worker still running.
@@ -173,7 +175,7 @@ Public Class main2
                         s = strFilename
                         ' This keeps the last path segment, e.g. "C:\in\doc.txt" gives "doc.txt",
                         ' written to "<out>\doc.txt.aes.sfe".
-                        strParts = Split(s, "\")
+                        strParts = Split(s, IO.Path.DirectorySeparatorChar)
                         o = -1
                         For p As Integer = 0 To strParts.Length - 1
                             If strParts(p) <> "" Then
@@ -333,7 +335,7 @@ Public Class main2
                     Dim strParts2() As String
                     Dim i As Integer
                     ' This keeps only the file name, e.g. "C:\in\sub\a.txt" becomes "a.txt".
-                    strParts2 = Split(strEncryptedFilename, "\")
+                    strParts2 = Split(strEncryptedFilename, IO.Path.DirectorySeparatorChar)
                     i = -1
                     For p As Integer = 0 To strParts2.Length - 1
                         If strParts2(p) <> "" Then
