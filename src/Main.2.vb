@@ -112,7 +112,7 @@ Partial Public Class Main
                     ' C:\in, the file C:\in\sub\a.txt.aes.sfe has directory C:\in\sub, which
                     ' splits into "" and "\sub", giving D:\out\sub\a.txt. A top-level file splits
                     ' into "" and "", giving D:\out\a.txt.
-                    Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & "\" & strOutputdecryptedFile
+                    Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & IO.Path.DirectorySeparatorChar & strOutputdecryptedFile
                     If My.Computer.FileSystem.DirectoryExists(System.IO.Path.GetDirectoryName(strOutputFinalpathEX)) = False Then
                         ' A failed directory creation is only logged. The decrypt below still runs
                         ' with that path, and its result decides the log line.
@@ -590,7 +590,7 @@ Partial Public Class Main
                 Crypto.Encoding = Crypto.EncodingType.BASE_64
                 SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File in: " & strFileinlist)
                 Dim Divideoutpath() = Split(System.IO.Path.GetDirectoryName(strFileinlist), strSelectedinfolder)
-                Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & "\" & System.IO.Path.GetFileName(strFileinlist) & ".aes.sfe"
+                Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileName(strFileinlist) & ".aes.sfe"
                 My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(strOutputFinalpathEX))
                 If Crypto.EncryptFile(strFileinlist, strOutputFinalpathEX) = True Then
                     SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File Encrypted: " & strOutputFinalpathEX)

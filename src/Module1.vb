@@ -191,7 +191,8 @@ Module Module1
         '     to allow Right-Click Option
         '  5) Write all of the program settings into a Settings.ini File located at: C:\temp\Simple File Encryptor\settings.ini
         Dim StrSplit() As String
-        If Not My.Computer.FileSystem.FileExists("c:\temp\Simple File Encryptor\settings.ini") Then
+        '- This check, as the one in SettingsINI_Read, puts the platform's separator in place of "\", so it finds the file where "\" is none (Mono).
+        If Not My.Computer.FileSystem.FileExists(Replace("c:\temp\Simple File Encryptor\settings.ini", "\", IO.Path.DirectorySeparatorChar)) Then
             '- At this point the Settings.ini file does not exist, let's check Home Install, or Install if not already there at the Home Location.
             Try
                 If Not My.Computer.FileSystem.DirectoryExists("c:\temp\Simple File Encryptor") Then
@@ -371,7 +372,7 @@ Module Module1
     '- End Homebuild() Sub
 
     Public Function SettingsINI_Read()
-        If Not My.Computer.FileSystem.FileExists(strHomeDir & "\settings.ini") Then
+        If Not My.Computer.FileSystem.FileExists(Replace(strHomeDir & "\settings.ini", "\", IO.Path.DirectorySeparatorChar)) Then
             Return False
         End If
         Try
