@@ -52,7 +52,7 @@ Partial Public Class Main
                 ' decryption succeeded. DeletePermanently bypasses the Recycle Bin.
                 If boolRadioKeepOriginals_isselected = False And boolErrorEncDec = False Then
                     Try
-                        My.Computer.FileSystem.DeleteFile(txtEncryptfile.Text, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                        My.Computer.FileSystem.DeleteFile(txtEncryptfile.Text, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                         SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Unencrypted file deleted: " & txtEncryptfile.Text)
                     Catch ex As Exception
                         SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error: Unable to delete the unencrypted file - " & ex.Message)
@@ -138,7 +138,7 @@ Partial Public Class Main
                     ' even when others in the batch succeeded.
                     If boolRadioKeepOriginals_isselected = False And boolFileDecrypted = True Then
                         Try
-                            My.Computer.FileSystem.DeleteFile(strFileinlist, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                            My.Computer.FileSystem.DeleteFile(strFileinlist, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Unencrypted file deleted: " & strFileinlist)
                         Catch ex As Exception
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error: Unable to delete the unencrypted file - " & ex.Message)
@@ -370,7 +370,7 @@ Partial Public Class Main
                     boolIsEncryptedIN = True
                     If boolRadioKeepOriginals_isselected = False Then
                         Try
-                            My.Computer.FileSystem.DeleteFile(strSelectedfile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                            My.Computer.FileSystem.DeleteFile(strSelectedfile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Unencrypted file deleted: " & strSelectedfile)
                         Catch ex As Exception
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Error: Unable to delete the unencrypted file - " & ex.Message)

@@ -141,7 +141,7 @@ Partial Public Class Main
                             ' The uncompressed original is deleted only in single-file mode, after
                             ' compression succeeded, and before strSelectedfile is renamed to the
                             ' .gz path.
-                            My.Computer.FileSystem.DeleteFile(strSelectedfile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                            My.Computer.FileSystem.DeleteFile(strSelectedfile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - Uncompressed file deleted: " & strSelectedfile)
                         Catch ex As Exception
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - Error: Unable to delete the uncompressed file - " & ex.Message)

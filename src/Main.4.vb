@@ -75,7 +75,7 @@ Partial Public Class Main
         If boolerror = False Then
             If Module1.boolRadioKeepOriginals_isselected = False Then
                 Try
-                    My.Computer.FileSystem.DeleteFile(fi.FullName, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                    My.Computer.FileSystem.DeleteFile(fi.FullName, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                     SetText_rtxtSystemout(Date.Now & " - Uncompressed file deleted: " & fi.FullName)
                 Catch ex As Exception
                     SetText_rtxtSystemout(Date.Now & " - Error: Unable to delete the uncompressed file - " & ex.Message)
@@ -319,7 +319,7 @@ Partial Public Class Main
         End If
         If chkDelorg.CheckState = CheckState.Checked Then
             Try
-                My.Computer.FileSystem.DeleteFile(lstEncryptbox_Queue.Items.Item(0), UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(lstEncryptbox_Queue.Items.Item(0), UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                 If chkOutput.CheckState = CheckState.Checked Then
                     SetText_rtxtSystemout(Date.Now & " - Encrypt Box unencrypted file deleted: " & lstEncryptbox_Queue.Items.Item(0))
                 End If

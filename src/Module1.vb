@@ -71,6 +71,8 @@ Module Module1
         Password.Focus()
         Dim TEXT_2 As String
         TEXT_2 = "{" & text & "}"
+        '- A plain character is sent as itself: only key names and SendKeys' own symbols go in braces (Mono refuses any other in braces).
+        If text.Length = 1 AndAlso "+^%~(){}[]".IndexOf(text) < 0 Then TEXT_2 = text
         SendKeys.Send(TEXT_2)
         '- The focus is on the input window before sending the key, that way, the screen never needs to leave the virtual keyboard.
     End Sub

@@ -17,6 +17,7 @@ Friend Module TestHost
     ''' Each is answered by closing it, which reads as No.
     ''' </summary>
     Public ReadOnly DialogsSeen As New List(Of String)
+    Private closer As Timer
 
     ''' <summary>
     ''' A new working folder holding the exe; returns it.
@@ -27,9 +28,12 @@ Friend Module TestHost
         File.Copy(GetType(Crypto).Assembly.Location, Path.Combine(dir, "SimpleFileEncryptor.exe"))
         Environment.CurrentDirectory = dir
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub() CloseDialogs()
-        closer.Start()
+        If closer Is Nothing Then
+            Threading.ThreadPool.SetMinThreads(64, 64) 'the workers start at once
+            closer = New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub() CloseDialogs()
+            closer.Start()
+        End If
         Return dir
     End Function
 
@@ -38,9 +42,17 @@ Friend Module TestHost
             If f.GetType().Name.Contains("MessageBox") Then
                 DialogsSeen.Add(f.Text)
                 f.Close()
+            ElseIf f.GetType().Name = "DialogForm" Then
+                'a file or folder dialog whose choice the test has set: its Open, Save or OK button
+                DialogsSeen.Add(f.Text)
+                AllControls(f).OfType(Of Button)().First(Function(b) {"Open", "Save", "OK"}.Contains(b.Text)).PerformClick()
             End If
         Next
     End Sub
+
+    Private Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
 
     ''' <summary>
     ''' Pumps messages until the condition holds; fails the test after the timeout.
@@ -59,6 +71,8 @@ Friend Module TestHost
     ''' </summary>
     Public Function StartMain() As Main
         NewHome()
+        boolCheckforUpdateStartup = False 'no update check at start-up: the machine has no internet
+        Forms.Main = Nothing 'a new window, as at a new start
         Dim m = Forms.Main
         m.Show()
         WaitFor(Function() Not m.BWHomeBuild.IsBusy AndAlso File.Exists(Home("settings.ini")))

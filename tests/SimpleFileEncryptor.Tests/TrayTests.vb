@@ -1,0 +1,48 @@
+Public Class TrayTests
+    Private Const Pass As String = "Abcdefgh1"
+
+    <Fact>
+    Public Sub EncryptBoxEncryptsANewFileBesideItAndDeletesTheOriginal()
+        Dim m = StartMain()
+        Dim box = Path.Combine(Environment.CurrentDirectory, "box")
+        Directory.CreateDirectory(box)
+        m.TabControlEncText.SelectedIndex = 2
+        m.txtEncryptboxlocation.Text = box
+        m.chkDelorg.Checked = True
+        m.chkOutput.Checked = True
+        strPassword = ""
+        m.btnEncryptboxEnable.PerformClick()
+        EnterPassword(Pass)
+        WaitFor(Function() m.TimerEncryptBox.Enabled)
+        File.WriteAllText(Path.Combine(box, "new.txt"), "dropped in")
+        WaitFor(Function() File.Exists(Path.Combine(box, "new.txt.aes.sfe")) AndAlso Not File.Exists(Path.Combine(box, "new.txt")))
+        m.StopToolStripMenuItem.PerformClick() 'the tray's Encrypt Box > Stop
+        Assert.False(m.FSWEncryptBox.EnableRaisingEvents)
+
+        Crypto.Key = Pass
+        Assert.True(Crypto.DecryptFile(Path.Combine(box, "new.txt.aes.sfe"), Path.Combine(box, "back.txt")))
+        Assert.Equal("dropped in", File.ReadAllText(Path.Combine(box, "back.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub TrayEncryptAndDecryptAFileWithTheWindowHidden()
+        Dim m = StartMain()
+        Dim plain = Path.Combine(Environment.CurrentDirectory, "tray.bin")
+        File.WriteAllBytes(plain, RandomBytes(500))
+        m.WindowState = FormWindowState.Minimized 'minimize to tray hides the window
+        WaitFor(Function() Not m.Visible)
+
+        m.OFDEncDecFiles.FileName = plain
+        m.FileToolStripMenuItem1.PerformClick() 'Encrypt > File
+        EnterPassword(Pass)
+        WaitFor(Function() File.Exists(plain & ".aes.sfe") AndAlso strPassword = "")
+        File.Delete(plain)
+
+        m.OFDEncDecFiles.FileName = plain & ".aes.sfe"
+        m.FileToolStripMenuItem2.PerformClick() 'Decrypt > File
+        EnterPassword(Pass)
+        WaitFor(Function() File.Exists(plain))
+        Assert.Equal(RandomBytes(500), File.ReadAllBytes(plain))
+        Assert.False(m.Visible)
+    End Sub
+End Class
