@@ -72,7 +72,9 @@ Partial Public Class Main
             End If
 
         End Using
-        If boolerror = False Then
+        ' The uncompressed file is deleted only once its .gz exists, so skipped files (compression
+        ' off, hidden, already .gz) are never removed.
+        If boolerror = False And File.Exists(fi.FullName & ".gz") Then
             If Module1.boolRadioKeepOriginals_isselected = False Then
                 Try
                     My.Computer.FileSystem.DeleteFile(fi.FullName, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)

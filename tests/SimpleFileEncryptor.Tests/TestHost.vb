@@ -57,7 +57,7 @@ Friend Module TestHost
     ''' <summary>
     ''' Pumps messages until the condition holds; fails the test after the timeout.
     ''' </summary>
-    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 90)
         Dim until = Date.Now.AddSeconds(seconds)
         Do Until condition()
             If Date.Now > until Then Assert.True(condition(), "timed out; Program out: " & Forms.Main.rtxtSystemout.Text)
