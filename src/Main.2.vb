@@ -655,16 +655,17 @@ Partial Public Class Main
         Password.Show()
     End Sub
     Public Sub Encrypt()
-        RadioFiles.Checked = True
-        txtEncryptfile.Text = strSelectedfile
-        txtDecryptfile.Text = strSelectedoutfile
+        TrayFileMode()
         btnEncryptfile_Click(btnEncryptfile, EventArgs.Empty)
     End Sub
     Public Sub Decrypt()
+        TrayFileMode()
+        btnDecryptFile_Click(btnDecryptFile, EventArgs.Empty)
+    End Sub
+    Private Sub TrayFileMode()
         RadioFiles.Checked = True
         txtEncryptfile.Text = strSelectedfile
         txtDecryptfile.Text = strSelectedoutfile
-        btnDecryptFile_Click(btnDecryptFile, EventArgs.Empty)
     End Sub
     Public Sub DecryptFolder()
         txtEncryptfile.Text = strSelectedinfolder
