@@ -25,7 +25,7 @@ Public Class TrayTests
     End Sub
 
     <Fact>
-    Public Sub TrayEncryptAndDecryptAFileWithTheWindowHidden()
+    Public Sub TrayEncryptsAndDecryptsAFileAndAFolderWithTheWindowHidden()
         Dim m = StartMain()
         Dim plain = Path.Combine(Environment.CurrentDirectory, "tray.bin")
         File.WriteAllBytes(plain, RandomBytes(500))
@@ -43,6 +43,19 @@ Public Class TrayTests
         EnterPassword(Pass)
         WaitFor(Function() File.Exists(plain))
         Assert.Equal(RandomBytes(500), File.ReadAllBytes(plain))
+
+        Dim dir = Path.Combine(Environment.CurrentDirectory, "trayfolder")
+        Directory.CreateDirectory(dir)
+        File.WriteAllBytes(Path.Combine(dir, "x.bin"), RandomBytes(50))
+        m.FBDEncDecFolders.SelectedPath = dir
+        m.FolderToolStripMenuItem.PerformClick() 'Encrypt > Folder
+        EnterPassword(Pass)
+        WaitFor(Function() File.Exists(Path.Combine(dir, "x.bin.aes.sfe")) AndAlso strPassword = "")
+        File.Delete(Path.Combine(dir, "x.bin"))
+        m.FolderToolStripMenuItem1.PerformClick() 'Decrypt > Folder
+        EnterPassword(Pass)
+        WaitFor(Function() File.Exists(Path.Combine(dir, "x.bin")))
+        Assert.Equal(RandomBytes(50), File.ReadAllBytes(Path.Combine(dir, "x.bin")))
         Assert.False(m.Visible)
     End Sub
 End Class
