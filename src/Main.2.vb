@@ -584,10 +584,10 @@ Partial Public Class Main
             PBTotal.Visible = True
             PBTotal.Value = 0
             PBTotal.Maximum = objfilecollection.Count
+            Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
+            Crypto.Key = strPassword 'key for AES; cleared once, after the loop
+            Crypto.Encoding = Crypto.EncodingType.BASE_64
             For Each strFileinlist In objfilecollection
-                Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
-                Crypto.Key = strPassword 'key for AES
-                Crypto.Encoding = Crypto.EncodingType.BASE_64
                 SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File in: " & strFileinlist)
                 Dim Divideoutpath() = Split(System.IO.Path.GetDirectoryName(strFileinlist), strSelectedinfolder)
                 Dim strOutputFinalpathEX = strSelectedoutfolder & Divideoutpath(1) & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileName(strFileinlist) & ".aes.sfe"
