@@ -418,23 +418,26 @@ Partial Public Class Main
             Exit Sub
         End If
 
+        If chkSubdirectories.Checked = True Then
+            FSWEncryptBox.IncludeSubdirectories = True
+        Else
+            FSWEncryptBox.IncludeSubdirectories = False
+        End If
         Try
-            ' If the filter or path setter throws, the catch turns raising events off again, so
-            ' the watcher never runs with partly applied settings.
-            FSWEncryptBox.EnableRaisingEvents = True
+            ' Raising events is turned off while the settings are applied and on again after
+            ' them, as a running watcher may keep the filter it started with (Mono's does). If
+            ' the filter or path setter throws, the catch leaves raising events off, so the
+            ' watcher never runs with partly applied settings.
+            FSWEncryptBox.EnableRaisingEvents = False
             FSWEncryptBox.Filter = txtEncryptBox_Filter.Text
             FSWEncryptBox.Path = txtEncryptboxlocation.Text
+            FSWEncryptBox.EnableRaisingEvents = True
             WAVSuccess.Play()
         Catch ex As Exception
             SetText_rtxtSystemout(Date.Now & " - Unable to start Encrypt Box.  The settings are incorrect." & vbNewLine & ex.Message)
             FSWEncryptBox.EnableRaisingEvents = False
             Exit Sub
         End Try
-        If chkSubdirectories.Checked = True Then
-            FSWEncryptBox.IncludeSubdirectories = True
-        Else
-            FSWEncryptBox.IncludeSubdirectories = False
-        End If
         Module1.boolLoadfromEncryptbox_form = True
         Password.Show()
     End Sub

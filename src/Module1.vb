@@ -68,7 +68,8 @@ Module Module1
 
     Public Sub AddKey(ByVal text As String)
         '- The only way to send a super key like Shift is with an encapsulated string.  I am using this Sub to Accept the keys pressed and then convert them to the format VB expects for Special Keys.
-        Password.Focus()
+        '- The key goes to the password box the user was in (the first one while the keyboard button has the focus); under Mono, focusing the form alone leaves the key with the Keyboard window.
+        If TypeOf Password.ActiveControl Is TextBox Then Password.ActiveControl.Focus() Else Password.txtPassword1.Focus()
         Dim TEXT_2 As String
         TEXT_2 = "{" & text & "}"
         '- A plain character is sent as itself: only key names and SendKeys' own symbols go in braces (Mono refuses any other in braces).

@@ -76,18 +76,37 @@ Public Class TextTests
     <Fact>
     Public Sub KeyboardKeysTypeIntoThePasswordBox()
         NewHome()
-        boolIsDecryptpasswordentry = True
+        boolIsDecryptpasswordentry = False 'a new password: both boxes
         Dim p = Forms.Password
-        p.Show()
-        p.btnKeyboard.PerformClick()
         Dim k = Forms.Keyboard
+        p.Show()
+        ClickedOn(p, p.btnKeyboard)
+        p.btnKeyboard.PerformClick()
         WaitFor(Function() k.Visible)
-        p.txtPassword1.Focus()
+        ClickedOn(k, k.BQ)
         k.BQ.PerformClick()
         k.BEXCLAMATION1.PerformClick()
         WaitFor(Function() p.txtPassword1.Text.Length = 2, 10)
-        Assert.Equal(k.BQ.Text & "1", p.txtPassword1.Text)
+        Assert.Equal("q1", p.txtPassword1.Text)
+
+        ClickedOn(p, p.txtPassword2) 'the second box, then Toggle Case and a letter
+        ClickedOn(k, k.btnCase)
+        k.btnCase.PerformClick()
+        k.BQ.PerformClick()
+        WaitFor(Function() p.txtPassword2.Text.Length = 1, 10)
+        Assert.Equal("Q", p.txtPassword2.Text)
+        Assert.Equal("q1", p.txtPassword1.Text)
         k.Close()
         p.Cancel.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' What a mouse click on a control does first: its window becomes the active one and the
+    ''' control takes the focus.
+    ''' </summary>
+    Private Sub ClickedOn(ByVal f As Form, ByVal c As Control)
+        f.Activate()
+        WaitFor(Function() Form.ActiveForm Is f, 10)
+        c.Focus()
     End Sub
 End Class

@@ -2,25 +2,32 @@ Public Class TrayTests
     Private Const Pass As String = "Abcdefgh1"
 
     <Fact>
-    Public Sub EncryptBoxEncryptsANewFileBesideItAndDeletesTheOriginal()
+    Public Sub EncryptBoxEncryptsANewMatchingFileBesideItAndDeletesTheOriginal()
         Dim m = StartMain()
         Dim box = Path.Combine(Environment.CurrentDirectory, "box")
         Directory.CreateDirectory(box)
         m.TabControlEncText.SelectedIndex = 2
-        m.txtEncryptboxlocation.Text = box
+        m.FBDEncryptbox_Encrypt_Source.SelectedPath = box
+        m.btnEncryptBox_Path.PerformClick() 'the path browsed for, as a user does
+        m.txtEncryptBox_Filter.Text = "*.log"
+        m.chkSubdirectories.Checked = False
         m.chkDelorg.Checked = True
         m.chkOutput.Checked = True
         strPassword = ""
         m.btnEncryptboxEnable.PerformClick()
         EnterPassword(Pass)
         WaitFor(Function() m.TimerEncryptBox.Enabled)
-        File.WriteAllText(Path.Combine(box, "new.txt"), "dropped in")
-        WaitFor(Function() File.Exists(Path.Combine(box, "new.txt.aes.sfe")) AndAlso Not File.Exists(Path.Combine(box, "new.txt")))
+        File.WriteAllText(Path.Combine(box, "keep.txt"), "not for the box")
+        File.WriteAllText(Path.Combine(box, "new.log"), "dropped in")
+        'keep.txt came first: had it been queued, it would be done before new.log
+        WaitFor(Function() File.Exists(Path.Combine(box, "new.log.aes.sfe")) AndAlso Not File.Exists(Path.Combine(box, "new.log")))
+        Assert.Equal("not for the box", File.ReadAllText(Path.Combine(box, "keep.txt")))
+        Assert.False(File.Exists(Path.Combine(box, "keep.txt.aes.sfe")))
         m.StopToolStripMenuItem.PerformClick() 'the tray's Encrypt Box > Stop
         Assert.False(m.FSWEncryptBox.EnableRaisingEvents)
 
         Crypto.Key = Pass
-        Assert.True(Crypto.DecryptFile(Path.Combine(box, "new.txt.aes.sfe"), Path.Combine(box, "back.txt")))
+        Assert.True(Crypto.DecryptFile(Path.Combine(box, "new.log.aes.sfe"), Path.Combine(box, "back.txt")))
         Assert.Equal("dropped in", File.ReadAllText(Path.Combine(box, "back.txt")))
     End Sub
 
