@@ -136,11 +136,11 @@ Partial Public Class Main
                 boolIsCompressed = True
 
                 If boolRadioFiles_isselected = True Then
-                    If boolRadioKeepOriginals_isselected = False Then
+                    If boolRadioKeepOriginals_isselected = False And My.Computer.FileSystem.FileExists(strSelectedfile & ".gz") Then
                         Try
                             ' The uncompressed original is deleted only in single-file mode, after
-                            ' compression succeeded, and before strSelectedfile is renamed to the
-                            ' .gz path.
+                            ' compression succeeded and made its .gz (a hidden or .gz file gets
+                            ' none), and before strSelectedfile is renamed to the .gz path.
                             My.Computer.FileSystem.DeleteFile(strSelectedfile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                             SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - Uncompressed file deleted: " & strSelectedfile)
                         Catch ex As Exception
@@ -486,9 +486,8 @@ Partial Public Class Main
                     If boolFromDecryptedIN = True Then
                         boolFromDecryptedIN = False
 
-                        ' Both branches append ".aes.sfe" to the chosen name. The only difference
-                        ' is that this one clears boolFromDecryptedIN.
-                        strSelectedoutfile = SaveFileDialogDecrypt.FileName + ".aes.sfe"
+                        ' Decrypt mode: the chosen name is the decrypted file, so nothing is appended.
+                        strSelectedoutfile = SaveFileDialogDecrypt.FileName
                         SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File out: " & strSelectedoutfile)
                         txtDecryptfile.Text = strSelectedoutfile
                     Else

@@ -17,6 +17,7 @@ Partial Public Class Main
 
         ' Get the stream of the source file.
         Dim boolerror As Boolean = False
+        Dim boolCompressed As Boolean = False
         Using inFile As FileStream = fi.OpenRead()
             ' This counts every file passed in, including hidden and .gz files that are skipped,
             ' so the "i/n" label advances for them too.
@@ -44,8 +45,8 @@ Partial Public Class Main
                                 SetText_rtxtSystemout(Date.Now & ": Starting compression of " & fi.Name)
                                 Do Until numRead = 0
                                     Compress.Write(buffer, 0, numRead)
-                                    numRead = inFile.Read(buffer, 0, buffer.Length)
                                     intTotalbytes = intTotalbytes + numRead
+                                    numRead = inFile.Read(buffer, 0, buffer.Length)
                                     ' Percentage of bytes counted so far, rounded by Format to a
                                     ' whole number: intTotalbytes 5000 of intLen 10000 gives 50.
                                     intPerc = Format(intTotalbytes / intLen * 100, "0")
@@ -62,19 +63,22 @@ Partial Public Class Main
                                 Else
                                     SetText_lblPBTotalPerc("100% " & intCompressionfilecounteri & "/" & intCompressionfilecounter)
                                 End If
-                                SetText_rtxtSystemout(Date.Now & ": Finished compression of " & fi.Name & " from " & Format(fi.Length / 1024, "0.000") & " KB to " & Format(outFile.Length / 1024, "0.000") & " KB")
                             End Using
                         End Using
+                        ' The size is read once the gzip stream is closed and has written all of it.
+                        boolCompressed = True
+                        SetText_rtxtSystemout(Date.Now & ": Finished compression of " & fi.Name & " from " & Format(fi.Length / 1024, "0.000") & " KB to " & Format(FileLen(fi.FullName & ".gz") / 1024, "0.000") & " KB")
                     End If
                 Catch ex As Exception
                     boolerror = True
+                    boolErrorCompress = True 'reported by BWCompress_RunWorkerCompleted, which then neither deletes nor encrypts
                 End Try
             End If
 
         End Using
-        ' The uncompressed file is deleted only once its .gz exists, so skipped files (compression
-        ' off, hidden, already .gz) are never removed.
-        If boolerror = False And File.Exists(fi.FullName & ".gz") Then
+        ' The uncompressed file is deleted only once this call has written its .gz, so skipped files
+        ' (compression off, hidden, already .gz) are never removed.
+        If boolerror = False And boolCompressed = True Then
             If Module1.boolRadioKeepOriginals_isselected = False Then
                 Try
                     My.Computer.FileSystem.DeleteFile(fi.FullName, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
@@ -233,8 +237,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub FSWEncryptBox_Created(ByVal sender As System.Object, ByVal e As System.IO.FileSystemEventArgs) Handles FSWEncryptBox.Created
-        ' The output folder is always the watcher root, even when the new file is in a
-        ' subdirectory.
+        ' strSelectedoutfolder is always the watcher root, even when the new file is in a
+        ' subdirectory; the worker writes the output beside the new file.
         Module1.strSelectedoutfolder = FSWEncryptBox.Path
         Dim strEncryptbox_Filename_INTemp As String
         Dim strEncryptbox_Filename_IN As String
@@ -293,10 +297,10 @@ Partial Public Class Main
         ReDim Preserve arrFileInArr(intArrayRecount)
         Dim strEncryptbox_Filename_IN As String = arrFileInArr(intArrayRecount)
         Dim strEncryptbox_Filename_OUT As String = Module1.strSelectedoutfolder & "\" & strEncryptbox_Filename_IN & ".aes.sfe"
-        strEncryptboxFile_IN = strEncryptbox_Filename_OUT
         Dim strEncryptbox_Folder As String
         strEncryptbox_Folder = GetDirectoryName(lstEncryptbox_Queue.Items.Item(0))
         strEncryptbox_Filename_OUT = strEncryptbox_Folder & "\" & strEncryptbox_Filename_IN & ".aes.sfe"
+        strEncryptboxFile_IN = strEncryptbox_Filename_OUT 'the path logged: the output beside the new file
 
         If Crypto.EncryptFile(lstEncryptbox_Queue.Items.Item(0), strEncryptbox_Filename_OUT) = True Then
             boolErrorEncDec = False
@@ -319,7 +323,8 @@ Partial Public Class Main
 
 
         End If
-        If chkDelorg.CheckState = CheckState.Checked Then
+        ' The original is deleted only once its encrypted copy has been written.
+        If chkDelorg.CheckState = CheckState.Checked And boolErrorEncDec = False And e.Error Is Nothing Then
             Try
                 My.Computer.FileSystem.DeleteFile(lstEncryptbox_Queue.Items.Item(0), UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                 If chkOutput.CheckState = CheckState.Checked Then

@@ -740,13 +740,13 @@ Partial Class Main
         'OFDPublickey
         '
         Me.OFDPublickey.DefaultExt = "key.sfe"
-        Me.OFDPublickey.Filter = """Key files|*.key.sfe|All files|*.*"""
+        Me.OFDPublickey.Filter = "Key files|*.key.sfe|All files|*.*"
         Me.OFDPublickey.Title = "Select Key"
         '
         'SFDNewKeyPair
         '
         Me.SFDNewKeyPair.DefaultExt = "key.sfe"
-        Me.SFDNewKeyPair.Filter = """*.key.sfe""|*.key.sfe|All files|*.*"""
+        Me.SFDNewKeyPair.Filter = "*.key.sfe|*.key.sfe|All files|*.*"
         Me.SFDNewKeyPair.ShowHelp = True
         '
         'FBDEncDecFolders

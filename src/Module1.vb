@@ -122,6 +122,9 @@ Module Module1
             '- This exception is catched when the Password for the Key used to Decrypt is incorrect
             AES_Decrypted = False
             '- Bool Var = false
+        Catch ex As FormatException
+            '- The text is not Base64, so it is no cipher text
+            AES_Decrypted = False
         End Try
         Decoding = AES_Decrypted
     End Function
@@ -201,7 +204,7 @@ Module Module1
                 If Not My.Computer.FileSystem.DirectoryExists("c:\temp\Simple File Encryptor") Then
                     Try
                         My.Computer.FileSystem.CreateDirectory("c:\temp\Simple File Encryptor")
-                        My.Computer.FileSystem.CopyFile(My.Application.Info.AssemblyName & ".exe", "c:\temp\Simple File Encryptor\SimpleFileEncryptor.exe", True)
+                        My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe", "c:\temp\Simple File Encryptor\SimpleFileEncryptor.exe", True)
                         '- Set the Global Home Directory Var strHomeDir because at this point, the program may be running from the exe file but neither the installation directory or the settings.ini file exists.
                         strHomeDir = "c:\temp\Simple File Encryptor"
                         boolHomebuild_FailInstalldirectory = False
@@ -260,7 +263,7 @@ Module Module1
         Else
             '- A home install exists in c:\temp\Simple File Encryptor\, a copy of the latest release will be copied to it.
             Try
-                My.Computer.FileSystem.CopyFile(My.Application.Info.AssemblyName & ".exe", "c:\temp\Simple File Encryptor\SimpleFileEncryptor.exe", True)
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe", "c:\temp\Simple File Encryptor\SimpleFileEncryptor.exe", True)
             Catch
             End Try
             strHomeDir = "c:\temp\Simple File Encryptor"
@@ -678,7 +681,7 @@ Module Module1
 
             sw.WriteLine("TASKLIST /v /FI " & Chr(34) & "WINDOWTITLE eq Simple File Encryptor - RC" & Chr(34) & ">" & Chr(34) & "c:\temp\Simple File Encryptor\pid.ini" & Chr(34))
             '-  Read PID and write PID to PID.ini File
-            sw.WriteLine("for /f " & Chr(34) & "tokens=1,2,3 skip=3 delims= " & Chr(34) & " %%A in (C:\temp\Simple~1\pid.ini) do (set intPid=%%B)")
+            sw.WriteLine("for /f " & Chr(34) & "usebackq tokens=1,2,3 skip=3 delims= " & Chr(34) & " %%A in (" & Chr(34) & "c:\temp\Simple File Encryptor\pid.ini" & Chr(34) & ") do (set intPid=%%B)")
 
             '- Write PID to Console so there is a record of it.
             sw.WriteLine("echo PID=%intPid%>" & Chr(34) & "c:\temp\Simple File Encryptor\pid.ini" & Chr(34))

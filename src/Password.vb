@@ -271,8 +271,8 @@ Public Class Password
             End 'End all execution no password was entered.
         End If
 
-        ' These flags are cleared so the Disposed handler does not click those buttons again with
-        ' a password set earlier.
+        ' These flags are cleared so the Disposed handler does not resume those tasks (or start the
+        ' Encrypt Box) with a password set earlier.
         If boolGobacktoEncrypt = True Then
             boolGobacktoEncrypt = False
         End If
@@ -280,6 +280,12 @@ Public Class Password
         If boolGobacktoDecrypttext = True Then
             boolGobacktoDecrypttext = False
         End If
+        boolGoBacktoEncryptSUB = False
+        boolGoBacktoEncryptFolderSUB = False
+        boolGoBacktoDecryptFolderSUB = False
+        boolGoBacktoDecryptSUB = False
+        boolGobacktoDecryptfile = False
+        boolLoadfromEncryptbox_form = False
 
         Me.Close()
 

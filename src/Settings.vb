@@ -389,8 +389,9 @@ Public Class Settings
             ' value.
             If (My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", "SimpleFileEncryptor", Nothing) IsNot Nothing) Then
                 Try
-                    My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("SimpleFileEncryptor")
-                    My.Computer.Registry.CurrentUser.Close()
+                    Using keyRun = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                        keyRun.DeleteValue("SimpleFileEncryptor")
+                    End Using 'closes the Run key on both paths
                     boolRunatstartup = False
                     lblRunatstartup.Text = "Disabled"
                     lblRunatstartup.ForeColor = Color.Crimson

@@ -190,6 +190,9 @@ Public Class main2
                         If .EncryptFile(strFilename, strOutfileinfolder) = True Then
                             ' This pauses 200 ms per encrypted file, e.g. 50 files add about 10 s.
                             System.Threading.Thread.Sleep(200)
+                            ' The field counts the encrypted files (the local o shadows it here). It
+                            ' is counted after the pause, in which the watcher logs this file as o + 1.
+                            Me.o = Me.o + 1
                         Else
                             boolFileEncryptError = True
                         End If
@@ -198,10 +201,6 @@ Public Class main2
                     boolFileEncryptError = True
                 End Try
             End If
-            ' The local o declared inside the With block has gone out of scope here, so this
-            ' increments the field counter. Failed files are counted too, so a full run reports
-            ' f/f.
-            o = o + 1
         Next
     End Sub
     Private Sub BWEncryptFolderRun_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWEncryptFolderRun.RunWorkerCompleted
@@ -295,6 +294,7 @@ Public Class main2
             ' The designer filter "*.sfe" would miss decrypted outputs, because they no longer end
             ' in .sfe, so decryption watches every file name.
             Me.FSWFoldEncOut.Filter = "*.*" 'need to make sure that it watches for all files being decrypted
+            Me.FSWFoldEncOut.IncludeSubdirectories = True 'outputs keep their subfolders
             PBMain2.Style = ProgressBarStyle.Blocks
             PBMain2.Maximum = f
             Me.FSWFoldEncOut.Path = strSelectedinfolder
@@ -346,14 +346,15 @@ Public Class main2
                     ReDim Preserve strParts2(i)
                     Dim strDecryptedFileName As String = strParts2(i)
 
-                    ' Subfolder structure is flattened, so same-named files from different
-                    ' subfolders get the same output path.
-                    Dim strOutPutDecryptedFile As String = strSelectedoutfolder & "\" & strDecryptedFileName
+                    ' The path below strSelectedinfolder is kept, e.g. "C:\in\sub\a.txt" goes to
+                    ' "<out>\sub\a.txt", so same-named files from different subfolders stay apart.
+                    Dim strOutPutDecryptedFile As String = strSelectedoutfolder & Mid(strEncryptedFilename, Len(strSelectedinfolder) + 1)
 
 
                     ' This pauses 300 ms per decrypted file, e.g. 50 files add about 15 s.
                     If .DecryptFile(strFilename, strOutPutDecryptedFile) = True Then
                         System.Threading.Thread.Sleep(300)
+                        Me.o = Me.o + 1 'the field counts the decrypted files, as in the encrypt run
                     Else
                         SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File failed to Decrypt: " & strDecryptedFileName)
                         boolFileEncryptError = True
@@ -361,14 +362,11 @@ Public Class main2
                 End With
 
             End If
-            ' This is the field o, not the local o used above. It counts every listed file,
-            ' including ones that failed to decrypt.
-            o = o + 1
         Next
     End Sub
     Private Sub BWDecryptFolderRun_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWDecryptFolderRun.RunWorkerCompleted
         boolEncDecFinished = True
-        If boolFileEncryptError = True Then
+        If boolFileEncryptError = True Or e.Error IsNot Nothing Then
             WAVError.Play()
             SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Folder Decryption Finished with errors." & o & "/" & f & " decrypted.")
         Else

@@ -41,8 +41,18 @@ Public Class CommandLineTests
         Assert.True(File.Exists(Path.Combine(dir, "two.txt.aes.sfe")))
         File.Delete(Path.Combine(dir, "one.txt"))
         File.Delete(Path.Combine(dir, "two.txt"))
+        'same-named files in two sub folders are each decrypted in their own folder
+        For Each strSub In {"a", "b"}
+            Directory.CreateDirectory(Path.Combine(dir, strSub))
+            File.WriteAllText(Path.Combine(dir, strSub, "x.txt"), strSub)
+            Crypto.Key = "Abcdefgh1"
+            Crypto.EncryptFile(Path.Combine(dir, strSub, "x.txt"), Path.Combine(dir, strSub, "x.txt.aes.sfe"))
+            File.Delete(Path.Combine(dir, strSub, "x.txt"))
+        Next
         RunMain2(4, dir)
         Assert.Equal(RandomBytes(100), File.ReadAllBytes(Path.Combine(dir, "one.txt")))
         Assert.Equal(RandomBytes(200), File.ReadAllBytes(Path.Combine(dir, "two.txt")))
+        Assert.Equal("a", File.ReadAllText(Path.Combine(dir, "a", "x.txt")))
+        Assert.Equal("b", File.ReadAllText(Path.Combine(dir, "b", "x.txt")))
     End Sub
 End Class

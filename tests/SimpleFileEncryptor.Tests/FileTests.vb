@@ -31,7 +31,8 @@ Public Class FileTests
 
         File.Delete(plain)
         m.txtEncryptfile.Text = plain & ".aes.sfe"
-        m.txtDecryptfile.Text = plain
+        m.txtDecryptfile.Text = "" 'Decrypt asks where to save: the name chosen is the decrypted file
+        m.SaveFileDialogDecrypt.FileName = plain
         strPassword = Pass
         m.btnDecryptFile.PerformClick()
         Assert.Equal(data, File.ReadAllBytes(plain))
@@ -103,5 +104,16 @@ Public Class FileTests
         Using gz As New IO.Compression.GZipStream(File.OpenRead(plain & ".back.gz"), IO.Compression.CompressionMode.Decompress), reader As New StreamReader(gz)
             Assert.Equal(File.ReadAllText(plain), reader.ReadToEnd())
         End Using
+
+        'a file that is already .gz is not compressed again, so Remove Originals must keep it
+        Dim gzFile = Path.Combine(Path.GetDirectoryName(plain), "old.gz")
+        File.WriteAllText(gzFile, "already compressed")
+        m = FileTab(gzFile, gzFile & ".aes.sfe")
+        m.RadioCompressYes.Checked = True
+        m.RadioRemoveOriginalFiles.Checked = True
+        strPassword = Pass
+        m.btnEncryptfile.PerformClick()
+        WaitFor(Function() m.rtxtSystemout.Text.Contains("File failed to Encrypt")) 'there is no old.gz.gz
+        Assert.True(File.Exists(gzFile))
     End Sub
 End Class

@@ -13,5 +13,13 @@ Public Class StartupTests
         homebuild()
         Assert.True(boolCheckforUpdateStartup)
         Assert.Contains("UPDATECHECK=TRUE", File.ReadAllText(Home("settings.ini")))
+
+        'a first start from another working folder (no exe in it) still installs the home
+        NewHome()
+        File.Delete("SimpleFileEncryptor.exe")
+        strHomeDir = "" 'as in a new process
+        homebuild()
+        Assert.True(File.Exists(Home("SimpleFileEncryptor.exe")))
+        Assert.True(File.Exists(Home("settings.ini")))
     End Sub
 End Class

@@ -23,8 +23,18 @@ Public Class TrayTests
         WaitFor(Function() File.Exists(Path.Combine(box, "new.log.aes.sfe")) AndAlso Not File.Exists(Path.Combine(box, "new.log")))
         Assert.Equal("not for the box", File.ReadAllText(Path.Combine(box, "keep.txt")))
         Assert.False(File.Exists(Path.Combine(box, "keep.txt.aes.sfe")))
+        'its output cannot be written (a folder has that name): Delete Originals must keep the file
+        Directory.CreateDirectory(Path.Combine(box, "bad.log.aes.sfe"))
+        File.WriteAllText(Path.Combine(box, "bad.log"), "kept")
+        WaitFor(Function() m.rtxtSystemout.Text.Contains("Encrypt Box file failed to encrypt"))
+        Assert.True(File.Exists(Path.Combine(box, "bad.log")))
         m.StopToolStripMenuItem.PerformClick() 'the tray's Encrypt Box > Stop
         Assert.False(m.FSWEncryptBox.EnableRaisingEvents)
+        'Start again, the password still set from before: Cancel leaves the box stopped
+        m.btnEncryptboxEnable.PerformClick()
+        WaitFor(Function() Forms.Password.Visible)
+        Forms.Password.Cancel.PerformClick()
+        Assert.False(m.TimerEncryptBox.Enabled)
 
         Crypto.Key = Pass
         Assert.True(Crypto.DecryptFile(Path.Combine(box, "new.log.aes.sfe"), Path.Combine(box, "back.txt")))
