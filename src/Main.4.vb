@@ -296,7 +296,7 @@ Partial Public Class Main
         Next
         ReDim Preserve arrFileInArr(intArrayRecount)
         Dim strEncryptbox_Filename_IN As String = arrFileInArr(intArrayRecount)
-        Dim strEncryptbox_Filename_OUT As String = Module1.strSelectedoutfolder & "\" & strEncryptbox_Filename_IN & ".aes.sfe"
+        Dim strEncryptbox_Filename_OUT As String
         Dim strEncryptbox_Folder As String
         strEncryptbox_Folder = GetDirectoryName(lstEncryptbox_Queue.Items.Item(0))
         strEncryptbox_Filename_OUT = strEncryptbox_Folder & "\" & strEncryptbox_Filename_IN & ".aes.sfe"
