@@ -8,7 +8,6 @@ Imports Microsoft.Win32
 Imports Microsoft.Win32.Registry
 Imports System.Threading.Thread
 Imports System.Net.NetworkInformation
-Imports SimpleFileEncryptor.Pinvoke
 
 
 Partial Public Class Main
