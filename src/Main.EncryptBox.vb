@@ -300,7 +300,7 @@ Partial Public Class Main
         Dim strEncryptbox_Folder As String
         strEncryptbox_Folder = GetDirectoryName(lstEncryptbox_Queue.Items.Item(0))
         strEncryptbox_Filename_OUT = strEncryptbox_Folder & "\" & strEncryptbox_Filename_IN & ".aes.sfe"
-        strEncryptboxFile_IN = strEncryptbox_Filename_OUT 'the path logged: the output beside the new file
+        strEncryptboxFile_OUT = strEncryptbox_Filename_OUT 'the path logged: the output beside the new file
 
         If Crypto.EncryptFile(lstEncryptbox_Queue.Items.Item(0), strEncryptbox_Filename_OUT) = True Then
             boolErrorEncDec = False
@@ -316,9 +316,9 @@ Partial Public Class Main
     Private Sub BWEncryptBox_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWEncryptBox.RunWorkerCompleted
         If chkOutput.CheckState = CheckState.Checked Then
             If boolErrorEncDec = False Then
-                SetText_rtxtSystemout(Date.Now & " - Encrypt Box file encrypted: " & strEncryptboxFile_IN)
+                SetText_rtxtSystemout(Date.Now & " - Encrypt Box file encrypted: " & strEncryptboxFile_OUT)
             Else
-                SetText_rtxtSystemout(Date.Now & " - Encrypt Box file failed to encrypt: " & strEncryptboxFile_IN)
+                SetText_rtxtSystemout(Date.Now & " - Encrypt Box file failed to encrypt: " & strEncryptboxFile_OUT)
             End If
 
 

@@ -271,18 +271,18 @@ Partial Public Class Main
             Dim strbuildversion As String
             strbuildversion = My.Application.Info.Version.ToString()
 
-            Dim intVersionarray As String()
+            Dim strVersionarray As String()
 
-            intVersionarray = Split(strbuildversion, ".")
+            strVersionarray = Split(strbuildversion, ".")
 
-            Dim intVersion As String
-            intVersion = intVersionarray(0) & intVersionarray(1) & intVersionarray(2) & intVersionarray(3)
+            Dim strVersion As String
+            strVersion = strVersionarray(0) & strVersionarray(1) & strVersionarray(2) & strVersionarray(3)
 
             ' The first request only tests general internet reachability. The version page is
             ' queried only if it succeeds, and a False result for that page is reported as an
             ' update being available.
             If UpdateCheck("http://www.google.com") = True Then
-                If UpdateCheck("http://www.cybetor.example/" & intVersion & ".html") = False Then
+                If UpdateCheck("http://www.cybetor.example/" & strVersion & ".html") = False Then
                     boolUpdateAvailiable = True
                 Else
                     boolLatestVersion = True

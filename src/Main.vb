@@ -167,7 +167,7 @@ Partial Public Class Main
     ''' </summary>
     Dim intCompressionfilecounter As Integer
     Dim intCompressionfilecounteri As Integer
-    Dim strEncryptboxFile_IN As String ' For encryptbox muilti file ...
+    Dim strEncryptboxFile_OUT As String ' For encryptbox muilti file ...
     Dim boolUpdateAvailiable As Boolean
     Dim boolLatestVersion As Boolean
     Dim boolNoInternetConnection As Boolean

@@ -70,11 +70,11 @@ Module Module1
         '- The only way to send a super key like Shift is with an encapsulated string.  I am using this Sub to Accept the keys pressed and then convert them to the format VB expects for Special Keys.
         '- The key goes to the password box the user was in (the first one while the keyboard button has the focus); under Mono, focusing the form alone leaves the key with the Keyboard window.
         If TypeOf Password.ActiveControl Is TextBox Then Password.ActiveControl.Focus() Else Password.txtPassword1.Focus()
-        Dim TEXT_2 As String
-        TEXT_2 = "{" & text & "}"
+        Dim strSendKeys As String
+        strSendKeys = "{" & text & "}"
         '- A plain character is sent as itself: only key names and SendKeys' own symbols go in braces (Mono refuses any other in braces).
-        If text.Length = 1 AndAlso "+^%~(){}[]".IndexOf(text) < 0 Then TEXT_2 = text
-        SendKeys.Send(TEXT_2)
+        If text.Length = 1 AndAlso "+^%~(){}[]".IndexOf(text) < 0 Then strSendKeys = text
+        SendKeys.Send(strSendKeys)
         '- The focus is on the input window before sending the key, that way, the screen never needs to leave the virtual keyboard.
     End Sub
 

@@ -9,10 +9,10 @@ Public Class Settings
     Private Sub Settings_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         lblWinIntERR.Visible = False
         lblRunStartERR.Visible = False
-        int1 = 0
-        int2 = 0
-        Int3 = 0
-        int4 = 0
+        intCheckupdatesCount = 0
+        intMintotrayCount = 0
+        intWinIntCount = 0
+        intStartupCount = 0
     End Sub
 
     Private Sub Settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -110,17 +110,17 @@ Public Class Settings
         ' Forced to 2 however many CheckedChanged events the designer and the assignments above
         ' raised. Only a change of Checked counts, so Indeterminate to Checked raises none. The
         ' user's first click then makes 3 and saves.
-        int1 = 2
-        int2 = 2
-        Int3 = 2
-        int4 = 2
+        intCheckupdatesCount = 2
+        intMintotrayCount = 2
+        intWinIntCount = 2
+        intStartupCount = 2
     End Sub
 
-    Private int1 As Integer
+    Private intCheckupdatesCount As Integer
     Private Sub chkSettings_Checkupdates_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSettings_Checkupdates.CheckedChanged
-        int1 = int1 + 1
+        intCheckupdatesCount = intCheckupdatesCount + 1
 
-        If int1 > 2 Then
+        If intCheckupdatesCount > 2 Then
             If chkSettings_Checkupdates.CheckState = CheckState.Checked Then
                 boolCheckforUpdateStartup = True
                 lblCheckupdates.Text = "Enabled"
@@ -135,11 +135,11 @@ Public Class Settings
             End If
         End If
     End Sub
-    Private int2 As Integer
+    Private intMintotrayCount As Integer
     Private Sub chkSettings_PD_MinimizetoTray_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSettings_PD_MinimizetoTray.CheckedChanged
-        int2 = int2 + 1
+        intMintotrayCount = intMintotrayCount + 1
 
-        If int2 > 2 Then
+        If intMintotrayCount > 2 Then
             If chkSettings_PD_MinimizetoTray.CheckState = CheckState.Checked Then
                 boolMinimizetoSystemTray = True
                 lblSettings_PD_Mintotray.Text = "Enabled"
@@ -154,10 +154,10 @@ Public Class Settings
             End If
         End If
     End Sub
-    Private Int3 As Integer
+    Private intWinIntCount As Integer
     Private Sub chkSettings_RemoveWindowsIntergration_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSettings_RemoveWindowsIntergration.CheckedChanged
-        Int3 = Int3 + 1
-        If Int3 > 2 Then
+        intWinIntCount = intWinIntCount + 1
+        If intWinIntCount > 2 Then
             ' A False flag means a real user change. A True flag means this event came from
             ' SaveWinInt reverting the box after a failure, so it is consumed here and the
             ' registry is not tried again.
@@ -169,10 +169,10 @@ Public Class Settings
             End If
         End If
     End Sub
-    Private int4 As Integer
+    Private intStartupCount As Integer
     Private Sub chkSettings_WI_Startup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSettings_WI_Startup.CheckedChanged
-        int4 = int4 + 1
-        If int4 > 2 Then
+        intStartupCount = intStartupCount + 1
+        If intStartupCount > 2 Then
             ' Same rule as the Windows Integration handler: a True flag marks the revert from a
             ' failed SaveStartup.
             If boolSaveErrors = False Then

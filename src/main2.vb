@@ -11,8 +11,8 @@ Public Class main2
     ''' The counter is shared with the worker threads and the watcher handler, and is never reset
     ''' between runs.
     ''' </summary>
-    Private o As Integer = 0 'file counter for folder encryption
-    Private f As Integer 'number of files total to encrypt
+    Private intFilecounter As Integer = 0 'file counter for folder encryption
+    Private intFilestotal As Integer 'number of files total to encrypt
     Private strCurrentFileOut As String
     'With needs an expression: this field gives the With blocks below Crypto's shared members.
     Private Crypto As Crypto
@@ -158,10 +158,10 @@ Public Class main2
 
     'encrypt folder
     Private Sub BWEncryptFolderRun_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWEncryptFolderRun.DoWork
-        ' Only the top level is encrypted, while folder decryption searches all subdirectories. f
-        ' is recounted here and replaces the value FolderEnc set.
+        ' Only the top level is encrypted, while folder decryption searches all subdirectories.
+        ' intFilestotal is recounted here and replaces the value FolderEnc set.
         Dim infiles = My.Computer.FileSystem.GetFiles(strSelectedinfolder, FileIO.SearchOption.SearchTopLevelOnly)
-        f = infiles.Count
+        intFilestotal = infiles.Count
         For Each strFilename In infiles
             If strFilename <> "" Then
                 Try
@@ -190,9 +190,9 @@ Public Class main2
                         If .EncryptFile(strFilename, strOutfileinfolder) = True Then
                             ' This pauses 200 ms per encrypted file, e.g. 50 files add about 10 s.
                             System.Threading.Thread.Sleep(200)
-                            ' The field counts the encrypted files (the local o shadows it here). It
-                            ' is counted after the pause, in which the watcher logs this file as o + 1.
-                            Me.o = Me.o + 1
+                            ' This counts the encrypted files. It is counted after the pause, in which
+                            ' the watcher logs this file as intFilecounter + 1.
+                            intFilecounter = intFilecounter + 1
                         Else
                             boolFileEncryptError = True
                         End If
@@ -207,10 +207,10 @@ Public Class main2
         boolEncDecFinished = True
         If boolFileEncryptError = True Then
             WAVError.Play()
-            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encryption Finished with errors." & o & "/" & f & " encrypted.")
+            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encryption Finished with errors." & intFilecounter & "/" & intFilestotal & " encrypted.")
         Else
             WAVSuccess.Play()
-            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encryption Finished " & o & "/" & f & " encrypted.")
+            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encryption Finished " & intFilecounter & "/" & intFilestotal & " encrypted.")
             SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - SFE closing, click here to stop the auto close...")
             TimerEnd.Start()
         End If
@@ -234,10 +234,10 @@ Public Class main2
         Try
             SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Starting folder encryption process")
             Dim infiles = My.Computer.FileSystem.GetFiles(strSelectedinfolder, FileIO.SearchOption.SearchTopLevelOnly)
-            f = infiles.Count
+            intFilestotal = infiles.Count
             PBMain2.Style = ProgressBarStyle.Blocks
             ' Maximum is the file count, so each Increment(1) is one file.
-            PBMain2.Maximum = f
+            PBMain2.Maximum = intFilestotal
             ' The watcher raises Created only for files made directly in strSelectedinfolder, so
             ' progress steps only when the output folder is that same folder.
             Me.FSWFoldEncOut.Path = strSelectedinfolder
@@ -261,7 +261,7 @@ Public Class main2
             If strCurrentFileOut <> strfilename Then
                 strCurrentFileOut = strfilename
                 Try
-                    SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encrypted " & o + 1 & "/" & f & " : " & strfilenamepath)
+                    SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Encrypted " & intFilecounter + 1 & "/" & intFilestotal & " : " & strfilenamepath)
                     PBTotal_passinfo_value(1) 'step progress bar
                 Catch ex As Exception
                 End Try
@@ -273,7 +273,7 @@ Public Class main2
             If strCurrentFileOut <> strfilename Then
                 strCurrentFileOut = strfilename
                 Try
-                    SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Decrypted " & o + 1 & "/" & f & " : " & strfilenamepath)
+                    SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - File Decrypted " & intFilecounter + 1 & "/" & intFilestotal & " : " & strfilenamepath)
                     PBTotal_passinfo_value(1) 'step progress bar
                 Catch ex As Exception
                 End Try
@@ -289,14 +289,14 @@ Public Class main2
             SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Starting folder decryption process")
             'set up the folder watcher
             Dim infiles = My.Computer.FileSystem.GetFiles(strSelectedinfolder, FileIO.SearchOption.SearchAllSubDirectories, "*.aes.sfe")
-            f = infiles.Count
+            intFilestotal = infiles.Count
             Me.FSWFoldEncOut.Path = strSelectedinfolder
             ' The designer filter "*.sfe" would miss decrypted outputs, because they no longer end
             ' in .sfe, so decryption watches every file name.
             Me.FSWFoldEncOut.Filter = "*.*" 'need to make sure that it watches for all files being decrypted
             Me.FSWFoldEncOut.IncludeSubdirectories = True 'outputs keep their subfolders
             PBMain2.Style = ProgressBarStyle.Blocks
-            PBMain2.Maximum = f
+            PBMain2.Maximum = intFilestotal
             Me.FSWFoldEncOut.Path = strSelectedinfolder
             BWDecryptFolderRun.RunWorkerAsync()
         Catch ex As Exception
@@ -354,7 +354,7 @@ Public Class main2
                     ' This pauses 300 ms per decrypted file, e.g. 50 files add about 15 s.
                     If .DecryptFile(strFilename, strOutPutDecryptedFile) = True Then
                         System.Threading.Thread.Sleep(300)
-                        Me.o = Me.o + 1 'the field counts the decrypted files, as in the encrypt run
+                        intFilecounter = intFilecounter + 1 'counts the decrypted files, as in the encrypt run
                     Else
                         SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File failed to Decrypt: " & strDecryptedFileName)
                         boolFileEncryptError = True
@@ -368,10 +368,10 @@ Public Class main2
         boolEncDecFinished = True
         If boolFileEncryptError = True Or e.Error IsNot Nothing Then
             WAVError.Play()
-            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Folder Decryption Finished with errors." & o & "/" & f & " decrypted.")
+            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Folder Decryption Finished with errors." & intFilecounter & "/" & intFilestotal & " decrypted.")
         Else
             WAVSuccess.Play()
-            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Folder Decryption Finished " & o & "/" & f & " decrypted.")
+            SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Folder Decryption Finished " & intFilecounter & "/" & intFilestotal & " decrypted.")
             SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - SFE closing, click here to stop the auto close...")
             TimerEnd.Start()
         End If
