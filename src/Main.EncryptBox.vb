@@ -35,8 +35,7 @@ Partial Public Class Main
                                 ' Copy the source file into the compression stream.
                                 Dim buffer(4096) As Byte
                                 Dim numRead As Integer
-                                Dim LongLentemp As Long = fi.Length
-                                Dim intLen As Integer = CInt(LongLentemp.ToString)
+                                Dim intLen As Integer = CInt(fi.Length)
                                 Dim intPerc As Integer
                                 Dim intTotalbytes As Integer = 0
                                 PBTotal_passinfo(intLen)
@@ -243,7 +242,7 @@ Partial Public Class Main
         Dim strEncryptbox_Filename_INTemp As String
         Dim strEncryptbox_Filename_IN As String
         Dim strEncryptbox_Extension As String
-        strEncryptbox_Filename_INTemp = e.FullPath.ToString
+        strEncryptbox_Filename_INTemp = e.FullPath
         strEncryptbox_Filename_IN = e.Name
         strEncryptbox_Extension = System.IO.Path.GetExtension(strEncryptbox_Filename_INTemp)
         ' Outputs end in ".aes.sfe" and are written into the watched tree. Skipping ".sfe" stops
@@ -278,9 +277,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub BWEncryptBox_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWEncryptBox.DoWork
-        Dim Encrypt_password As String = Module1.strPassword
         Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
-        Crypto.Key = Encrypt_password
+        Crypto.Key = Module1.strPassword
         Crypto.Encoding = Crypto.EncodingType.BASE_64
 
         Dim strEncryptbox_Filename_INTemp As String = lstEncryptbox_Queue.Items.Item(0)

@@ -25,16 +25,13 @@ Partial Public Class Main
                 Exit Sub
             End If
             If strPassword = "" Then Exit Sub 'leave the sub if password is still blank
-            Dim ENCcrypto As Crypto.Algorithm, strENCkey As String
             ' Single-file mode uses the two text boxes. Folder mode reads strSelectedinfolder and
             ' strSelectedoutfolder instead.
             If boolRadioFiles_isselected = True Then
                 Me.Cursor = Cursors.AppStarting
                 'settings for Simple file encryptor
-                ENCcrypto = Crypto.Algorithm.Rijndael
-                strENCkey = strPassword 'key for AES
-                Crypto.EncryptionAlgorithm = ENCcrypto
-                Crypto.Key = strENCkey
+                Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
+                Crypto.Key = strPassword 'key for AES
                 Crypto.Encoding = Crypto.EncodingType.BASE_64
                 SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "Starting file decryption process")
                 If Crypto.DecryptFile(txtEncryptfile.Text, txtDecryptfile.Text) = True Then
@@ -82,15 +79,12 @@ Partial Public Class Main
                     ' The Crypto settings are set again on every pass because Crypto.Clear() runs
                     ' at the end of each pass.
                     If strFileinlist = "" Then Continue For
-                    ENCcrypto = Crypto.Algorithm.Rijndael
-                    strENCkey = strPassword 'key for AES
-                    Crypto.EncryptionAlgorithm = ENCcrypto
-                    Crypto.Key = strENCkey
+                    Crypto.EncryptionAlgorithm = Crypto.Algorithm.Rijndael
+                    Crypto.Key = strPassword 'key for AES
                     Crypto.Encoding = Crypto.EncodingType.BASE_64
                     SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - " & "File in: " & strFileinlist)
-                    Dim strFilePath As String = strFileinlist
                     'deletes sfedatastring, just keeps file to be decrypted
-                    Dim fileParts() As String = Split(strFilePath, ".aes.sfe", , CompareMethod.Binary)
+                    Dim fileParts() As String = Split(strFileinlist, ".aes.sfe", , CompareMethod.Binary)
                     dim i as integer
 					Dim UBfileParts As Integer = -1
                     ' This moves the non-empty parts to the front. UBfileParts ends as the index

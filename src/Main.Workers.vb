@@ -252,8 +252,7 @@ Partial Public Class Main
             ' deleted. GetProcessById throws when no process has that id, which also skips the
             ' delete.
             If PIDID <> 0 Then
-                Dim PROCESSID As Integer = PIDID
-                Dim myprocess As Process = Process.GetProcessById(PROCESSID)
+                Dim myprocess As Process = Process.GetProcessById(PIDID)
 
                 myprocess.Kill()
             End If
@@ -308,7 +307,7 @@ Partial Public Class Main
             answer = MsgBox("An update is availiable.  Would you like to update now?", MsgBoxStyle.YesNo, "Update Now")
             If answer = MsgBoxResult.Yes Then
                 Try
-                    Dim strURL As String = ("http://sourceforge.net/projects/simpfileencrypt/files/latest/download")
+                    Dim strURL As String = "http://sourceforge.net/projects/simpfileencrypt/files/latest/download"
                     Shell("explorer.exe " & strURL, AppWinStyle.NormalFocus)
                 Catch ex As Exception
                     SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - ERROR - Failed to connect.")

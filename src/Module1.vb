@@ -80,30 +80,25 @@ Module Module1
 
 
     Public Function Encoding(ByVal strPlainText As String, ByVal strPassword As String) As String
-        '- Function to Encrypt a string (strPlainText) and return as a new variable or Cipher Text (AES_Encrypted)
+        '- Function to Encrypt a string (strPlainText) and return as a new variable or Cipher Text (ciphertext)
         '- AES Encryption Code
-        Dim plaintext As String = strPlainText
         '- Define your Key and Initial Vector
         Dim AES As New AES_ENC(strPassword)     '- Call the Class for Encryption
         '- You can use any upper/lower case Alphabetic or numerical character.  Punct chars are ok too.
-        Dim ciphertext As String = AES.EncryptData(plaintext)
-        '- Run Public Sub AES_ENC   
-        Dim AES_Encrypted As String = ciphertext
-        '- Public Sub AES_Enc runs the Function EncryptData which codes the string "ciphertext" into the String "AES_Encrypted"
+        Dim ciphertext As String = AES.EncryptData(strPlainText)
+        '- Public Sub AES_Enc runs the Function EncryptData which codes the string "strPlainText" into the String "ciphertext"
         '-- Main Form 
         strEncryptedtext = ciphertext
         Main.picLoadcirc.Visible = False
         '-- End Main Form 
 
-        '-- Send back the "AES_Encrypted" string computed in Function Encoding
-        Encoding = AES_Encrypted
+        '-- Send back the "ciphertext" string computed in Function Encoding
+        Encoding = ciphertext
 
     End Function
 
     Public Function Decoding(ByVal strCipher As String, ByVal strPassword As String) As Boolean
         '- Function to Decrypt a string (strCipher) and if the decryption is successful, return "true" "AES_Decrypted = True" else "AES_Decrypted = False"
-        Dim ciphertext As String = strCipher
-        '- Must be Supplied the Encrypted String
         Dim AES As New AES_ENC(strPassword)
         '- Declare an Instance of the class AES_ENC
         '- Define the Key and Initial vector
@@ -113,7 +108,7 @@ Module Module1
 
         Try
             '- Run AES_ENG Function
-            plaintext = AES.DecryptData(ciphertext)
+            plaintext = AES.DecryptData(strCipher)
             '- Runs DecryptData Function which interprets the ciphertext into the varibale plaintext (Decoded)
             AES_Decrypted = True
             '- Bool Var = True
@@ -131,8 +126,6 @@ Module Module1
 
     Public Function Decoding_StringReturn(ByVal strCipher As String, ByVal strPassword As String) As String
         '- This function is used to Decode in Line with the Text on Main2 Box - No Pass/Failed returned
-        Dim ciphertext As String = strCipher
-        '- Must be Supplied the Encrypted String
         Dim AES As New AES_ENC(strPassword)
         '- Declare an Instance of the class AES_ENC
         '- Define the Key and Initial vector
@@ -140,7 +133,7 @@ Module Module1
         '- Variable plaintext is a string
         Try
             '- Run AES_ENG Function
-            plaintext = AES.DecryptData(ciphertext)
+            plaintext = AES.DecryptData(strCipher)
             '- Runs DecryptData Function which interprets the ciphertext into the varibale plaintext (Decoded)
 
         Catch ex As System.Security.Cryptography.CryptographicException

@@ -139,12 +139,10 @@ Public Class Password
 
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim objIsGoodPassword As Object
         If boolLoadfromrightclick = True Then
             If boolEncryptFileRightClick = True Or boolEncryptFolderRightClick = True Then
                 Try
-                    objIsGoodPassword = PasswordCheck()
-                    If objIsGoodPassword = True Then
+                    If PasswordCheck() = True Then
                         ' Must be set before Close, because Close leads to the Disposed handler,
                         ' which ends the run while this is False.
                         boolSuccess = True
@@ -169,8 +167,7 @@ Public Class Password
 
             If boolDecryptFileRightClick = True Or boolDecryptFolderRightClick = True Then
                 Try
-                    objIsGoodPassword = PasswordCheck()
-                    If objIsGoodPassword = True Then
+                    If PasswordCheck() = True Then
                         boolSuccess = True
                         strPassword = txtPassword1.Text
                         SetText_rtxtMain2out(My.Computer.Clock.LocalTime & " - Password set")
@@ -196,8 +193,7 @@ Public Class Password
         End If
 
         Try
-            objIsGoodPassword = PasswordCheck()
-            If objIsGoodPassword = True Then
+            If PasswordCheck() = True Then
                 strPassword = txtPassword1.Text
 
 
@@ -303,7 +299,6 @@ Public Class Password
         intpassLen = txtPassword1.TextLength
         Dim cntr As Short = 0
 
-        Dim strteststring As String = txtPassword1.Text
         Dim boolUpper As Boolean = False
         Dim boolNum As Boolean = False
 

@@ -170,12 +170,10 @@ Public Class main2
                         .Key = strPassword
                         .Encoding = Crypto.EncodingType.BASE_64
                         Dim strParts() As String
-                        Dim s As String
                         Dim o As Integer
-                        s = strFilename
                         ' This keeps the last path segment, e.g. "C:\in\doc.txt" gives "doc.txt",
                         ' written to "<out>\doc.txt.aes.sfe".
-                        strParts = Split(s, IO.Path.DirectorySeparatorChar)
+                        strParts = Split(strFilename, IO.Path.DirectorySeparatorChar)
                         o = -1
                         For p As Integer = 0 To strParts.Length - 1
                             If strParts(p) <> "" Then
@@ -255,7 +253,7 @@ Public Class main2
     Private Sub FSWFolderEncOut_created(ByVal sender As Object, ByVal e As System.IO.FileSystemEventArgs) Handles FSWFoldEncOut.Created
 
         ' Specify what is done when a file is created.
-        Dim strfilenamepath As String = e.FullPath.ToString
+        Dim strfilenamepath As String = e.FullPath
         Dim strfilename As String = e.Name
         If boolEncryptFolderRightClick Then
             If strCurrentFileOut <> strfilename Then
@@ -316,12 +314,10 @@ Public Class main2
                     SetText_rtxtSystemout(My.Computer.Clock.LocalTime & " - File in: " & strFilename)
 
                     Dim strParts() As String
-                    Dim s As String
                     Dim o As Integer
-                    s = strFilename
                     ' This strips ".aes.sfe", e.g. "C:\in\sub\a.txt.aes.sfe" becomes
                     ' "C:\in\sub\a.txt".
-                    strParts = Split(s, ".aes.sfe")
+                    strParts = Split(strFilename, ".aes.sfe")
                     o = -1
                     For p As Integer = 0 To strParts.Length - 1
                         If strParts(p) <> "" Then
