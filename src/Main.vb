@@ -8,10 +8,6 @@ Partial Public Class Main
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind with Handles. Assigning a new instance to one of these fields
-    ''' moves the handlers to it and detaches them from the old one.
-    ''' </summary>
     Friend WithEvents TOP_Main_MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -21,10 +17,6 @@ Partial Public Class Main
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileDialogEncrypt As System.Windows.Forms.SaveFileDialog
     Friend WithEvents SaveFileDialogDecrypt As System.Windows.Forms.SaveFileDialog
-    ''' <summary>
-    ''' DoWork on a BackgroundWorker runs off the UI thread. Controls such as rtxtSystemout or
-    ''' PBTotal must only be updated from ProgressChanged or RunWorkerCompleted.
-    ''' </summary>
     Friend WithEvents BWEncrypt As System.ComponentModel.BackgroundWorker
     Friend WithEvents BWDecrypt As System.ComponentModel.BackgroundWorker
     Friend WithEvents BWLoadfile As System.ComponentModel.BackgroundWorker
@@ -68,9 +60,6 @@ Partial Public Class Main
     Friend WithEvents BWHomeBuild As System.ComponentModel.BackgroundWorker
     Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LaunchTheWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Windows Forms timers tick on the UI thread, so a long Tick handler blocks the window.
-    ''' </summary>
     Friend WithEvents TimerRC As System.Windows.Forms.Timer
     Friend WithEvents BWKillBatch As System.ComponentModel.BackgroundWorker
     Friend WithEvents lblOutput As System.Windows.Forms.LinkLabel
@@ -93,10 +82,6 @@ Partial Public Class Main
     Friend WithEvents btnEncryptboxEnable As System.Windows.Forms.Button
     Friend WithEvents txtEncryptBox_Filter As System.Windows.Forms.TextBox
     Friend WithEvents chkSubdirectories As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' A FileSystemWatcher can raise several events for one file, can report a file before its
-    ''' writer has closed it, and drops events when its internal buffer overflows.
-    ''' </summary>
     Friend WithEvents FSWEncryptBox As System.IO.FileSystemWatcher
     Friend WithEvents FBDEncryptbox_Encrypt_Source As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents btnEncryptBox_Path As System.Windows.Forms.Button
@@ -115,10 +100,6 @@ Partial Public Class Main
     Friend WithEvents chkSound_EB As System.Windows.Forms.CheckBox
     Friend WithEvents BWEncryptBox As System.ComponentModel.BackgroundWorker
     Friend WithEvents FAQToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Disposing the tray icon removes it at once. Otherwise it can stay in the tray after exit
-    ''' until the pointer passes over it.
-    ''' </summary>
     Friend WithEvents NI_SFEMain As System.Windows.Forms.NotifyIcon
     Friend WithEvents CMS_SFEMain As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents BWCheckforUpdateStartup As System.ComponentModel.BackgroundWorker
@@ -149,10 +130,6 @@ Partial Public Class Main
     'Other Variables
     Dim boolFirstchangeofRadioKeep As Boolean = False
     Dim boolFirstchangeofRadioCompress As Boolean = False
-    ''' <summary>
-    ''' Class-level Dim fields are Private to this form. Fields without an initializer start as
-    ''' False, 0 or Nothing.
-    ''' </summary>
     Dim boolErrorEncDec As Boolean
     Dim boolErrorCompress As Boolean
     Dim boolUpDwn_isdown As Boolean = True 'to tell if the arrow on main is up or down
@@ -162,9 +139,6 @@ Partial Public Class Main
     Dim boolFromDecryptedIN As Boolean
     Dim boolFromCompressclick As Boolean
     Dim boolIsCompressed As Boolean = False
-    ''' <summary>
-    ''' Both counters start at 0 for each new form.
-    ''' </summary>
     Dim intCompressionfilecounter As Integer
     Dim intCompressionfilecounteri As Integer
     Dim strEncryptboxFile_OUT As String ' For encryptbox muilti file ...
@@ -176,10 +150,6 @@ Partial Public Class Main
     Dim boolLoadMIN As Boolean
     Dim boolEncryptboxSettingsin As Boolean
 
-    ''' <summary>
-    ''' InitializeComponent must run before any control field is used. Until then every WithEvents
-    ''' field is Nothing, and no Handles clause is wired.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -187,15 +157,8 @@ Partial Public Class Main
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes sure the base form is disposed even if disposing one of the components
-        ' throws.
         Try
-            ' When disposing is False the call comes from the finalizer, and managed objects must
-            ' not be touched then. components stays Nothing when the designer registered nothing
-            ' in it.
             If disposing AndAlso components IsNot Nothing Then
-                ' This disposes everything the designer registered in this container, such as
-                ' timers and the tray icon, so none of them outlive the form.
                 components.Dispose()
             End If
         Finally
